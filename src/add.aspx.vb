@@ -663,5 +663,853 @@ Partial Public Class passwords_templates_add_aspx
         ' CustomizeFieldsPage already refers to it.
         Return default_ctrl
     End Function
+
+    ' The page's own path, against which its controls resolve their ~/ addresses.
+    Public Sub New()
+        Me.AppRelativeVirtualPath = "~/passwords/templates/add.aspx"
+    End Sub
+
+    ' What starts the page: its control tree is the html skeleton around one server form that holds the view.
+    <DebuggerNonUserCode()>
+    Protected Overrides Sub FrameworkInitialize()
+        MyBase.FrameworkInitialize()
+        Dim parser As IParserAccessor = Me
+        parser.AddParsedSubObject(New LiteralControl("<!DOCTYPE html>" & vbCrLf & "<html><head><title>Add template</title></head><body>" & vbCrLf))
+        Dim form As New HtmlForm
+        form.ID = "form1"
+        CType(form, IParserAccessor).AddParsedSubObject(Me.__BuildControlCustomizeFieldsPage())
+        parser.AddParsedSubObject(form)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "</body></html>" & vbCrLf))
+    End Sub
+
+    ' Hands the page's trace what the page inspector is given: the view's ID, type and child count, then
+    ' the other values as they come.
+    Private Sub __PageInspector_SetTraceData(ByVal data As Object())
+        Dim view As Control = CType(data(0), Control)
+        Dim values = data.Skip(1).Select(Function(value) If(value, "Nothing"))
+        Me.Trace.Write("PageInspector", String.Format("{0} ({1}) with {2} children; {3}", view.ID, view.GetType().FullName, view.Controls.Count, String.Join(", ", values)))
+    End Sub
+
+    ' The markup between the controls: a cell's end and the next cell's start, and a row of its own for
+    ' each field.
+    Private Const Cell As String = "</td><td>"
+
+    Private Shared Function Row(ByVal name As String) As String
+        Return "</td></tr>" & vbCrLf & "<tr><td>" & name & "</td><td>"
+    End Function
+
+    ' Each server control of the view: the stylesheet skin is applied first, then the ID its builder names.
+    Private Function Make(Of T As {Control, New})(ByVal id As String) As T
+        Dim ctrl As New T
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = id
+        Return ctrl
+    End Function
+
+    Private Function PlaceholderImage(ByVal id As String) As Image
+        Dim image = Make(Of Image)(id)
+        image.ImageUrl = "~/images/hint.png"
+        Return image
+    End Function
+
+    Private Function NameLabel(ByVal field As Integer) As Label
+        Dim label = Make(Of Label)("GenericField" & field & "Label")
+        label.Text = "Name"
+        label.AssociatedControlID = "GenericField" & field & "Textbox"
+        Return label
+    End Function
+
+    ' The field types a custom field can take; each but text has its settings container.
+    Private Function FieldTypes(ByVal id As String) As RadComboBox
+        Dim combo = Make(Of RadComboBox)(id)
+        For Each kind In {"Text", "Password", "Select", "Radio"}
+            combo.Items.Add(New RadComboBoxItem(kind, kind.ToLowerInvariant()))
+        Next
+        Return combo
+    End Function
+
+    Private Function SettingsDiv(ByVal id As String) As HtmlGenericControl
+        Dim div = Make(Of HtmlGenericControl)(id)
+        div.TagName = "div"
+        Return div
+    End Function
+
+    <DebuggerNonUserCode()> Private Function __BuildControl__control357() As LiteralControl
+        Return New LiteralControl("<table>" & vbCrLf & "<tr><th colspan=""4"">Standard fields ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlHintImage() As Image
+        Return PlaceholderImage("HintImage")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control358() As LiteralControl
+        Return New LiteralControl("</th></tr>" & vbCrLf & "<tr><th>Field</th><th>Show</th><th>Required</th><th>Hide column</th></tr>" & vbCrLf & "<tr><td>Title</td><td>")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlTitleCheckBox() As CheckBox
+        Return Make(Of CheckBox)("TitleCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control359() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlTitleRequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("TitleRequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control360() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlTitleHideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("TitleHideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control361() As LiteralControl
+        Return New LiteralControl(Row("User name"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlUserNameCheckBox() As CheckBox
+        Return Make(Of CheckBox)("UserNameCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control362() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlUserNameRequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("UserNameRequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control363() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlUserNameHideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("UserNameHideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control364() As LiteralControl
+        Return New LiteralControl(Row("Description"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlDescriptionCheckBox() As CheckBox
+        Return Make(Of CheckBox)("DescriptionCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control365() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlDescriptionRequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("DescriptionRequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control366() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlDescriptionHideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("DescriptionHideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control367() As LiteralControl
+        Return New LiteralControl(Row("Account type"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlAccountTypeCheckBox() As CheckBox
+        Return Make(Of CheckBox)("AccountTypeCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control368() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlAccountTypeRequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("AccountTypeRequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control369() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlAccountTypeHideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("AccountTypeHideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control370() As LiteralControl
+        Return New LiteralControl(Row("URL"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlURLCheckBox() As CheckBox
+        Return Make(Of CheckBox)("URLCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control371() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlURLRequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("URLRequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control372() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlURLHideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("URLHideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control373() As LiteralControl
+        Return New LiteralControl(Row("Password"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordCheckBox() As CheckBox
+        Return Make(Of CheckBox)("PasswordCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control374() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordRequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("PasswordRequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control375() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordHideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("PasswordHideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control376() As LiteralControl
+        Return New LiteralControl(Row("Password strength"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordStrengthCheckBox() As CheckBox
+        Return Make(Of CheckBox)("PasswordStrengthCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control377() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordStrengthRequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("PasswordStrengthRequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control378() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordStrengthHideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("PasswordStrengthHideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control379() As LiteralControl
+        Return New LiteralControl(Row("Expiry date"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlExpiryDateCheckBox() As CheckBox
+        Return Make(Of CheckBox)("ExpiryDateCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control380() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlExpiryDateRequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("ExpiryDateRequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control381() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlExpiryDateHideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("ExpiryDateHideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control382() As LiteralControl
+        Return New LiteralControl(Row("Notes"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlNotesCheckBox() As CheckBox
+        Return Make(Of CheckBox)("NotesCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control383() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlNotesRequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("NotesRequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control384() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlNotesHideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("NotesHideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control385() As LiteralControl
+        Return New LiteralControl("</td></tr></table>" & vbCrLf & "<table>" & vbCrLf & "<tr><th colspan=""8"">Custom fields ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlImage18() As Image
+        Return PlaceholderImage("Image18")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control386() As LiteralControl
+        Return New LiteralControl("</th></tr>" & vbCrLf & "<tr><th>Field</th><th>Use</th><th>Name</th><th>Required</th><th>Encrypt</th><th>Hide column</th><th>Type</th><th>Settings</th></tr>" & vbCrLf & "<tr><td>Custom field 1</td><td>")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField1CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField1CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control387() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField1Label() As Label
+        Return NameLabel(1)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control388() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField1Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField1Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control389() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField1RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField1RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control390() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField1EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField1EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control391() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField1HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField1HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control392() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField1FieldType() As RadComboBox
+        Return FieldTypes("GenField1FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control401() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField1Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField1Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control411() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField1Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField1Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control414() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField1Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField1Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control417() As LiteralControl
+        Return New LiteralControl(Row("Custom field 2"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField2CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField2CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control418() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField2Label() As Label
+        Return NameLabel(2)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control419() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField2Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField2Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control420() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField2RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField2RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control421() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField2EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField2EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control422() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField2HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField2HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control423() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField2FieldType() As RadComboBox
+        Return FieldTypes("GenField2FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control432() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField2Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField2Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control442() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField2Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField2Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control445() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField2Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField2Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control448() As LiteralControl
+        Return New LiteralControl(Row("Custom field 3"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField3CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField3CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control449() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField3Label() As Label
+        Return NameLabel(3)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control450() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField3Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField3Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control451() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField3RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField3RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control452() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField3EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField3EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control453() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField3HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField3HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control454() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField3FieldType() As RadComboBox
+        Return FieldTypes("GenField3FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control463() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField3Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField3Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control473() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField3Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField3Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control476() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField3Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField3Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control479() As LiteralControl
+        Return New LiteralControl(Row("Custom field 4"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField4CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField4CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control480() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField4Label() As Label
+        Return NameLabel(4)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control481() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField4Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField4Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control482() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField4RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField4RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control483() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField4EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField4EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control484() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField4HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField4HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control485() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField4FieldType() As RadComboBox
+        Return FieldTypes("GenField4FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control494() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField4Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField4Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control504() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField4Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField4Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control507() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField4Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField4Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control510() As LiteralControl
+        Return New LiteralControl(Row("Custom field 5"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField5CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField5CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control511() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField5Label() As Label
+        Return NameLabel(5)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control512() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField5Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField5Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control513() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField5RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField5RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control514() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField5EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField5EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control515() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField5HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField5HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control516() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField5FieldType() As RadComboBox
+        Return FieldTypes("GenField5FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control525() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField5Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField5Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control535() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField5Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField5Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control538() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField5Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField5Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control541() As LiteralControl
+        Return New LiteralControl(Row("Custom field 6"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField6CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField6CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control542() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField6Label() As Label
+        Return NameLabel(6)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control543() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField6Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField6Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control544() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField6RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField6RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control545() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField6EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField6EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control546() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField6HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField6HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control547() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField6FieldType() As RadComboBox
+        Return FieldTypes("GenField6FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control556() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField6Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField6Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control566() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField6Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField6Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control569() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField6Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField6Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control572() As LiteralControl
+        Return New LiteralControl(Row("Custom field 7"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField7CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField7CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control573() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField7Label() As Label
+        Return NameLabel(7)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control574() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField7Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField7Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control575() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField7RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField7RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control576() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField7EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField7EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control577() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField7HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField7HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control578() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField7FieldType() As RadComboBox
+        Return FieldTypes("GenField7FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control587() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField7Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField7Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control597() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField7Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField7Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control600() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField7Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField7Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control603() As LiteralControl
+        Return New LiteralControl(Row("Custom field 8"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField8CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField8CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control604() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField8Label() As Label
+        Return NameLabel(8)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control605() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField8Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField8Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control606() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField8RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField8RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control607() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField8EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField8EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control608() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField8HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField8HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control609() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField8FieldType() As RadComboBox
+        Return FieldTypes("GenField8FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control618() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField8Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField8Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control628() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField8Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField8Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control631() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField8Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField8Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control634() As LiteralControl
+        Return New LiteralControl(Row("Custom field 9"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField9CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField9CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control635() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField9Label() As Label
+        Return NameLabel(9)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control636() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField9Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField9Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control637() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField9RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField9RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control638() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField9EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField9EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control639() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField9HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField9HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control640() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField9FieldType() As RadComboBox
+        Return FieldTypes("GenField9FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control649() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField9Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField9Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control659() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField9Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField9Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control662() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField9Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField9Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control665() As LiteralControl
+        Return New LiteralControl(Row("Custom field 10"))
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField10CheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField10CheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control666() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField10Label() As Label
+        Return NameLabel(10)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control667() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField10Textbox() As TextBox
+        Return Make(Of TextBox)("GenericField10Textbox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control668() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField10RequiredCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField10RequiredCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control669() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField10EncryptCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField10EncryptCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control670() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenericField10HideColumnCheckBox() As CheckBox
+        Return Make(Of CheckBox)("GenericField10HideColumnCheckBox")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control671() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlGenField10FieldType() As RadComboBox
+        Return FieldTypes("GenField10FieldType")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control680() As LiteralControl
+        Return New LiteralControl(Cell)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlPasswordField10Settings() As HtmlGenericControl
+        Return SettingsDiv("PasswordField10Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control690() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlSelectField10Settings() As HtmlGenericControl
+        Return SettingsDiv("SelectField10Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control693() As LiteralControl
+        Return New LiteralControl(vbCrLf)
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControlRadioField10Settings() As HtmlGenericControl
+        Return SettingsDiv("RadioField10Settings")
+    End Function
+    <DebuggerNonUserCode()> Private Function __BuildControl__control696() As LiteralControl
+        Return New LiteralControl("</td></tr></table>" & vbCrLf)
+    End Function
 End Class
 End Namespace
