@@ -14,15 +14,19 @@ Public Class SiteFixture
         Loop
         server = Process.Start(New ProcessStartInfo("bash", Path.Combine(root, "start.sh")))
         Dim deadline = DateTime.Now.AddMinutes(3)
-        Do
+        Do Until Answers()
+            If DateTime.Now > deadline OrElse server.HasExited Then Throw New InvalidOperationException("The site did not start.")
             Threading.Thread.Sleep(1000)
-            Try
-                If Client.GetAsync(PagePath).Result.IsSuccessStatusCode Then Exit Do
-            Catch ex As AggregateException
-                If DateTime.Now > deadline OrElse server.HasExited Then Throw
-            End Try
         Loop
     End Sub
+
+    Private Function Answers() As Boolean
+        Try
+            Return Client.GetAsync(PagePath).Result.IsSuccessStatusCode
+        Catch ex As AggregateException
+            Return False
+        End Try
+    End Function
 
     Public Function GetPage() As String
         Return Client.GetStringAsync(PagePath).Result
