@@ -24,19 +24,19 @@ Partial Public Class passwords_templates_add_aspx
         ' Each call makes a fresh view and a fresh set of children. Calling the method a second
         ' time would point CustomizeFieldsPage at the new instance and leave the first one
         ' detached, so it should run once per page build.
-        Dim default_ctrl As New Telerik.Web.UI.RadPageView
+        Dim view As New Telerik.Web.UI.RadPageView
         ' The field is set before any child is built. CustomizeFieldsPage therefore already refers
         ' to this exact instance while the child builders run, and later page code that reads the
         ' field gets the same object that is returned below.
-        Me.CustomizeFieldsPage = default_ctrl
+        Me.CustomizeFieldsPage = view
         ' The stylesheet-theme skin is applied first so that anything assigned afterwards, such as
         ' the ID on the next line, overrides a skin value for the same property. If this call
         ' moved below the property assignments, the skin could overwrite them.
-        default_ctrl.ApplyStyleSheetSkin(Me)
+        view.ApplyStyleSheetSkin(Me)
         ' The ID is a fixed literal, so the view has the same identity on every request and
         ' FindControl lookups by this name keep working. It must stay unique among the view's
         ' siblings.
-        default_ctrl.ID = "CustomizeFieldsPage"
+        view.ID = "CustomizeFieldsPage"
         ' The view's content alternates between LiteralControl instances and server controls. Each
         ' literal carries the static HTML that sits before the next control, and the numbers in
         ' the literal names are only identifiers. The order of the calls alone decides where each
@@ -45,7 +45,7 @@ Partial Public Class passwords_templates_add_aspx
         ' The view is cast to IParserAccessor once, and every child goes through the same
         ' accessor. AddParsedSubObject is the entry point the page parser uses for nested content,
         ' and the base Control implementation appends the object to the child collection.
-        Dim parser As IParserAccessor = default_ctrl
+        Dim parser As IParserAccessor = view
         ' Add order is both render order and child index. Inserting, removing or reordering any
         ' AddParsedSubObject call shifts every later child. That moves the HTML and changes the
         ' positions that view state is matched against on postback, so the tree must be built the
@@ -657,11 +657,11 @@ Partial Public Class passwords_templates_add_aspx
         ' The trace hook receives the finished view as the first element of an array, together
         ' with fixed values that this method passes through unchanged. It runs only after every
         ' child is in place, so it always sees the complete subtree.
-        Me.__PageInspector_SetTraceData(New Object() {default_ctrl, Nothing, 93530, 66917, False})
+        Me.__PageInspector_SetTraceData(New Object() {view, Nothing, 93530, 66917, False})
         ' The populated view goes back to the caller. This method never adds the view to a parent,
         ' so it joins the page's control tree only where the caller places it, even though
         ' CustomizeFieldsPage already refers to it.
-        Return default_ctrl
+        Return view
     End Function
 
     ' The page's own path, against which its controls resolve their ~/ addresses.
